@@ -11,6 +11,7 @@ Public Class Toolbar
         ' Copies indexes, so these item lists must stay in the same order as Main's.
         tbpitch.SelectedIndex = Main.pitch.SelectedIndex
         tbmode.SelectedIndex = Main.mode.SelectedIndex
+        Timer1.Start()
     End Sub
 
     Private Sub Toolbar_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown

@@ -5,12 +5,9 @@
 
 Public Enum CooperativeLevel
     Normal = 1
-    Priority = 2
-    WritePrimary = 3
 End Enum
 
 Public Enum BufferPlayFlags
-    [Default] = 0
     Looping = 1
 End Enum
 

@@ -14,10 +14,19 @@ Public Class Toolbar
         Timer1.Start()
     End Sub
 
-    Private Sub Toolbar_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Me.Top = MousePosition.Y
-        Me.Left = MousePosition.X
+    ''' <summary>
+    ''' Where the cursor holds the form, from its corner; dragging keeps it there.
+    ''' </summary>
+    Dim grab As System.Drawing.Point
 
+    Private Sub Toolbar_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        grab = New System.Drawing.Point(MousePosition.X - Me.Left, MousePosition.Y - Me.Top)
+    End Sub
+
+    Private Sub Toolbar_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If e.Button = System.Windows.Forms.MouseButtons.None Then Exit Sub
+        Me.Top = MousePosition.Y - grab.Y
+        Me.Left = MousePosition.X - grab.X
     End Sub
 
     ''' <summary>

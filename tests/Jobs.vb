@@ -71,6 +71,21 @@ Public Class Jobs
         Assert.Equal(3, f.Main.mode.SelectedIndex)
     End Sub
 
+    <Fact()> Public Sub ToolbarDragsFromWhereItIsHeld()
+        toolbarMode(0, 0)
+        Dim mouse = Sub(name As String, button As MouseButtons) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Toolbar, {New MouseEventArgs(button, 1, 2, 2, 0)})
+        f.Toolbar.Location = New Drawing.Point(100, 100)
+        Cursor.Position = New Drawing.Point(110, 130)
+        mouse("OnMouseDown", MouseButtons.Left)
+        Assert.Equal(New Drawing.Point(100, 100), f.Toolbar.Location)
+        Cursor.Position = New Drawing.Point(160, 150)
+        mouse("OnMouseMove", MouseButtons.Left)
+        Assert.Equal(New Drawing.Point(150, 120), f.Toolbar.Location)
+        Cursor.Position = New Drawing.Point(200, 200)
+        mouse("OnMouseMove", MouseButtons.None)
+        Assert.Equal(New Drawing.Point(150, 120), f.Toolbar.Location)
+    End Sub
+
     <Fact()> Public Sub ClosingToolbarClosesMain()
         toolbarMode(0, 0)
         Dim main As Form = f.Main

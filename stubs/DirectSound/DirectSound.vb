@@ -12,12 +12,7 @@ Public Enum BufferPlayFlags
 End Enum
 
 Public Class Device
-    Private owner As Control
-    Private level As CooperativeLevel
-
     Public Sub SetCooperativeLevel(ByVal owner As Control, ByVal level As CooperativeLevel)
-        Me.owner = owner
-        Me.level = level
     End Sub
 End Class
 

@@ -56,7 +56,7 @@ Public Class Toolbar
         TrackBar1.Enabled = False
     End Sub
 
-    Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbpitch.SelectedIndexChanged
+    Private Sub tbpitch_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbpitch.SelectedIndexChanged
         Main.pitch.SelectedIndex = tbpitch.SelectedIndex
     End Sub
 

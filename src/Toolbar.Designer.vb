@@ -29,7 +29,7 @@ Partial Class Toolbar
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.tbpitch = New System.Windows.Forms.ToolStripComboBox
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton
+        Me.tbfull = New System.Windows.Forms.ToolStripButton
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.TrackBar1 = New System.Windows.Forms.TrackBar
         Me.ToolStrip1.SuspendLayout()
@@ -42,7 +42,7 @@ Partial Class Toolbar
         Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.None
         Me.ToolStrip1.Font = New System.Drawing.Font("Tahoma", 9.25!)
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tbplay, Me.tbstop, Me.tbrec, Me.tbmode, Me.ToolStripSeparator1, Me.tbpitch, Me.ToolStripSeparator2, Me.ToolStripButton4})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tbplay, Me.tbstop, Me.tbrec, Me.tbmode, Me.ToolStripSeparator1, Me.tbpitch, Me.ToolStripSeparator2, Me.tbfull})
         Me.ToolStrip1.Location = New System.Drawing.Point(3, 3)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -106,15 +106,15 @@ Partial Class Toolbar
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 30)
         '
-        'ToolStripButton4
+        'tbfull
         '
-        Me.ToolStripButton4.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton4.Font = New System.Drawing.Font("Tahoma", 9.25!, System.Drawing.FontStyle.Bold)
-        Me.ToolStripButton4.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton4.Name = "ToolStripButton4"
-        Me.ToolStripButton4.Size = New System.Drawing.Size(67, 27)
-        Me.ToolStripButton4.Text = "Full View"
-        Me.ToolStripButton4.ToolTipText = "Full"
+        Me.tbfull.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tbfull.Font = New System.Drawing.Font("Tahoma", 9.25!, System.Drawing.FontStyle.Bold)
+        Me.tbfull.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbfull.Name = "tbfull"
+        Me.tbfull.Size = New System.Drawing.Size(67, 27)
+        Me.tbfull.Text = "Full View"
+        Me.tbfull.ToolTipText = "Full"
         '
         'Timer1
         '
@@ -165,7 +165,7 @@ Partial Class Toolbar
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tbpitch As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbfull As System.Windows.Forms.ToolStripButton
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents tbmode As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar

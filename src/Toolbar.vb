@@ -32,7 +32,7 @@ Public Class Toolbar
     ''' <summary>
     ''' Hides instead of closing, since closing this form also closes Main.
     ''' </summary>
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+    Private Sub tbfull_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbfull.Click
         Me.Hide()
         Main.Show()
         Main.Focus()

@@ -58,7 +58,7 @@ Public Class Jobs
 
     <Fact()> Public Sub FullViewBringsMainBack()
         toolbarMode(0, 0)
-        f.Toolbar.ToolStripButton4.PerformClick()
+        f.Toolbar.tbfull.PerformClick()
         Assert.False(f.Toolbar.Visible)
         Assert.True(f.Main.Visible)
     End Sub
